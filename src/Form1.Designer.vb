@@ -168,7 +168,7 @@ Partial Class Form1
       'UtConverter4
       '
       Me.UtConverter4.ConvertOnClick = False
-      Me.UtConverter4.CurrentDirection = UnixTime.UTConverter.Direction.Inverse
+      Me.UtConverter4.CurrentDirection = UnixTime.UTConverter.Direction.Normal
       Me.UtConverter4.Location = New System.Drawing.Point(244, 122)
       Me.UtConverter4.Name = "UtConverter4"
       Me.UtConverter4.Size = New System.Drawing.Size(165, 20)

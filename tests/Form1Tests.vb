@@ -47,6 +47,10 @@ Public Class Form1Tests
     Assert.Equal("-885772800", Converter(1).Text)
     ClickConverter(3)
     Assert.Equal("999648000", Converter(3).Text)
+    Converter(4).Text = "999648000"
+    Converter(4).Refresh()
+    ClickConverter(4)
+    Assert.Equal("09/05/2001 00:00:00", Converter(4).Text)
   End Sub
 
   <Fact>
